@@ -564,11 +564,11 @@ Namespace DasNetBarChart
         End Sub
 
         Public Function GetCurveProperty(ByVal key As String) As DAS_FlatBarCurve
-            Return Curves.Named(key).Settings
+            Return Curves.SettingsOf(key)
         End Function
 
         Public Sub UpdateCurveProperty(ByVal key As String, ByVal curve As DAS_FlatBarCurve)
-            Curves.Named(key).Settings = curve
+            Curves.Update(key, curve)
             Invalidate()
         End Sub
 

@@ -263,4 +263,16 @@ Friend Class CurveList(Of T)
     Friend Function Named(ByVal key As String) As ChartCurve(Of T)
         Return First(Function(c) c.Key = key)
     End Function
+
+    ''' <summary>The settings of the curve added under key; the empty settings where there is none yet.</summary>
+    Friend Function SettingsOf(ByVal key As String) As T
+        Dim curve As ChartCurve(Of T) = Find(Function(c) c.Key = key)
+        Return If(curve Is Nothing, Nothing, curve.Settings)
+    End Function
+
+    ''' <summary>Replaces the settings of the curve added under key, where there is one.</summary>
+    Friend Sub Update(ByVal key As String, ByVal settings As T)
+        Dim curve As ChartCurve(Of T) = Find(Function(c) c.Key = key)
+        If curve IsNot Nothing Then curve.Settings = settings
+    End Sub
 End Class

@@ -118,11 +118,11 @@ Namespace DasNetDataChart
         End Sub
 
         Public Function GetCurveProperty(ByVal key As String) As TCurve
-            Return Curves.Named(key).Settings
+            Return Curves.SettingsOf(key)
         End Function
 
         Public Sub UpdateCurveProperty(ByVal key As String, ByVal curve As TCurve)
-            Curves.Named(key).Settings = curve
+            Curves.Update(key, curve)
             Invalidate()
         End Sub
 
