@@ -13,15 +13,20 @@ Friend Module FormDriver
     ''' <summary>Clicks the link named linkName and hands back the screen it opens, its timer stopped.</summary>
     Friend Function OpenScreen(Of T As Form)(ByVal main As DemoMDIFrm, ByVal linkName As String) As T
         Raise(main.Controls(linkName), "OnClick")
-        Dim screen As Object = main.MdiChildren.Single()
-        screen.Timer1.Enabled = False
+        Dim screen As Form = main.MdiChildren.Single()
+        Part(Of Timer)(screen, "Timer1").Enabled = False
         Return CType(screen, T)
     End Function
 
     ''' <summary>Raises the screen's timer tick, as the running timer does.</summary>
     Friend Sub Tick(ByVal screen As Object)
-        Raise(screen.Timer1, "OnTick")
+        Raise(Part(Of Timer)(screen, "Timer1"), "OnTick")
     End Sub
+
+    ''' <summary>The part of a form that its designer declares under name, such as a chart or its timer.</summary>
+    Friend Function Part(Of T)(ByVal owner As Object, ByVal name As String) As T
+        Return CType(owner.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(owner), T)
+    End Function
 
     ''' <summary>Raises an event through its protected On method, so that the program's Handles clauses run.</summary>
     Friend Sub Raise(ByVal target As Object, ByVal onMethod As String)
