@@ -94,14 +94,11 @@ Public Class BarScreenTests
         Using main As DemoMDIFrm = OpenMain()
             Dim screen As frmFlatBarChart = OpenScreen(Of frmFlatBarChart)(main, "lblFlatBarChart")
             Dim chart As DAS_Net_FlatBarChart = screen.DaS_Net_FlatBarChart1
-            Dim boxes As New Dictionary(Of CheckBox, String) From {
+            AssertFollows(chart, New Dictionary(Of CheckBox, String) From {
                 {screen.ChkGroupMode, "GroupMode"}, {screen.ChkGrpSingleBar, "SingleGroupBar"}, {screen.ChkGridVisible, "GridVisible"},
                 {screen.ChkGradientMode, "BarGradient"}, {screen.ChkHeaderVisible, "HeaderVisible"}, {screen.ChkFooterVisible, "FooterVisible"},
                 {screen.ChkPercentage, "ScalePercentage"}, {screen.ChkLegendVisible, "LegendVisible"}, {screen.ChkShowValue, "ActualValueVisible"},
-                {screen.chkShadow, "ControlShadow"}}
-            For Each box As KeyValuePair(Of CheckBox, String) In boxes
-                AssertFollows(box.Key, chart, box.Value)
-            Next
+                {screen.chkShadow, "ControlShadow"}})
 
             ' The designer checks Vertical before Load; the gaps it set stay.
             Assert.Equal({10, 10}, {chart.GroupGap, chart.BarGap})

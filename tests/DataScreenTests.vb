@@ -70,13 +70,10 @@ Public Class DataScreenTests
         Using main As DemoMDIFrm = OpenMain()
             Dim screen As frmXYChart = OpenScreen(Of frmXYChart)(main, "lblXYChart")
             Dim chart As DAS_Net_XYChart = screen.DaS_Net_XYChart1
-            Dim boxes As New Dictionary(Of CheckBox, String) From {
+            AssertFollows(chart, New Dictionary(Of CheckBox, String) From {
                 {screen.ChkBKGradientMode, "BkGradient"}, {screen.ChkOnlyChartArea, "BkRestrictedToChartPanel"}, {screen.ChkHeaderVisible, "HeaderVisible"},
                 {screen.ChkFooterVisible, "FooterVisible"}, {screen.ChkLegendVisible, "LegendVisible"}, {screen.chkCoordinate, "CoordinateAxesVisible"},
-                {screen.ChkXScaleVisible, "XScaleVisible"}, {screen.chkShadow, "ControlShadow"}}
-            For Each box As KeyValuePair(Of CheckBox, String) In boxes
-                AssertFollows(box.Key, chart, box.Value)
-            Next
+                {screen.ChkXScaleVisible, "XScaleVisible"}, {screen.chkShadow, "ControlShadow"}})
 
             Dim loaded As DAS_Net_XYChart.DAS_XYCurveVariable() = chart.Curves.Select(Function(c) c.Settings).ToArray()
             screen.ChkAreaMode.Checked = True
@@ -126,13 +123,10 @@ Public Class DataScreenTests
         Using main As DemoMDIFrm = OpenMain()
             Dim screen As frmAngularChart = OpenScreen(Of frmAngularChart)(main, "lblAngleChart")
             Dim chart As DAS_Net_AngularChart = screen.DaS_Net_AngularChart1
-            Dim boxes As New Dictionary(Of CheckBox, String) From {
+            AssertFollows(chart, New Dictionary(Of CheckBox, String) From {
                 {screen.ChkBKGradientMode, "BkGradient"}, {screen.ChkOnlyChartArea, "BkRestrictedToChartPanel"}, {screen.ChkHeaderVisible, "HeaderVisible"},
                 {screen.ChkFooterVisible, "FooterVisible"}, {screen.ChkLegendVisible, "LegendVisible"}, {screen.ChkGridVisible, "GridVisible"},
-                {screen.ChkScaleVisible, "ScaleVisible"}, {screen.chkShadow, "ControlShadow"}, {screen.ChkAuxVisible, "ShowAuxTexts"}}
-            For Each box As KeyValuePair(Of CheckBox, String) In boxes
-                AssertFollows(box.Key, chart, box.Value)
-            Next
+                {screen.ChkScaleVisible, "ScaleVisible"}, {screen.chkShadow, "ControlShadow"}, {screen.ChkAuxVisible, "ShowAuxTexts"}})
 
             Dim loaded As DAS_Net_AngularChart.DAS_AngleCurve() = chart.Curves.Select(Function(c) c.Settings).ToArray()
             screen.chkDisplayPnt.Checked = False

@@ -49,11 +49,13 @@ Friend Module FormDriver
         Return counts
     End Function
 
-    ''' <summary>Toggles the check box twice; the chart's property follows it each time.</summary>
-    Friend Sub AssertFollows(ByVal box As CheckBox, ByVal chart As Object, ByVal propertyName As String)
-        For Each value As Boolean In {Not box.Checked, box.Checked}
-            box.Checked = value
-            Assert.True(value = CBool(CallByName(chart, propertyName, CallType.Get)), box.Name & " -> " & propertyName)
+    ''' <summary>Toggles each check box twice; the chart property named beside it follows it each time.</summary>
+    Friend Sub AssertFollows(ByVal chart As Object, ByVal boxes As Dictionary(Of CheckBox, String))
+        For Each box As KeyValuePair(Of CheckBox, String) In boxes
+            For Each value As Boolean In {Not box.Key.Checked, box.Key.Checked}
+                box.Key.Checked = value
+                Assert.True(value = CBool(CallByName(chart, box.Value, CallType.Get)), box.Key.Name & " -> " & box.Value)
+            Next
         Next
     End Sub
 
