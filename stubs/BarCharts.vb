@@ -289,7 +289,7 @@ Namespace DasNetBarChart
         ''' GroupMode: a cluster a group, in the order added, of a bar an item, or of one stack where
         ''' SingleGroupBar is True; else a bar an item. GroupGap and BarGap space them along length.
         ''' </summary>
-        Friend Function Layout(ByVal length As Single) As List(Of BarSlot)
+        Friend Function Arrange(ByVal length As Single) As List(Of BarSlot)
             Dim slots As New List(Of BarSlot)
             Dim clusters As Integer = If(GroupMode, Groups.Count, Items.Count)
             Dim perCluster As Integer = If(GroupMode AndAlso Not SingleGroupBar, Items.Count, 1)
@@ -342,14 +342,13 @@ Namespace DasNetBarChart
             If plot.Width <= 0 OrElse plot.Height <= 0 OrElse ScaleMax() <= ScaleMin() Then Return
             If BkRestrictedToChartPanel Then PaintGradient(g, plot)
             DrawScale(g, plot)
-            Dim slots As List(Of BarSlot) = Layout(If(Vertical, plot.Width, plot.Height))
+            Dim slots As List(Of BarSlot) = Arrange(If(Vertical, plot.Width, plot.Height))
             For Each slot As BarSlot In slots
                 Dim a As PointF = PointAt(slot.From, slot.Low, plot), b As PointF = PointAt(slot.From + slot.Width, slot.Hi, plot)
                 FillBar(g, RectangleF.FromLTRB(Math.Min(a.X, b.X), Math.Min(a.Y, b.Y), Math.Max(a.X, b.X), Math.Max(a.Y, b.Y)), slot.Item)
             Next
             Using f As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-                For Each slot As BarSlot In slots
-                    If Not ActualValueVisible Then Exit For
+                For Each slot As BarSlot In If(ActualValueVisible, slots, New List(Of BarSlot))
                     Dim ends As Double = If(slot.Value < 0, slot.Low, slot.Hi)
                     Dim at As PointF = PointAt(slot.From + slot.Width / 2, ends, plot)
                     Dim away As Single = If(slot.Value < 0, 1, -1) * (Font.Height \ 2 + 2)
