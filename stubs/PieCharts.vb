@@ -74,9 +74,10 @@ Namespace DASNetPieChart
             Return True
         End Function
 
-        Friend Sub AddPiece(ByVal key As String, ByVal pieColor As Color, ByVal textColor As Color, ByVal text As String, ByVal percentage As Double, ByVal offset As Integer, ByVal height As Integer)
+        Friend Function AddPiece(ByVal key As String, ByVal pieColor As Color, ByVal textColor As Color, ByVal text As String, ByVal percentage As Double, ByVal offset As Integer, ByVal height As Integer) As PiePiece
             Pieces.Add(New PiePiece With {.Key = key, .PieColor = pieColor, .TextColor = textColor, .Text = text, .Percentage = percentage, .Offset = offset, .Height = height})
-        End Sub
+            Return Pieces(Pieces.Count - 1)
+        End Function
 
         Friend Function LegendEntries() As List(Of KeyValuePair(Of String, Color))
             Return Pieces.ConvertAll(Function(p) New KeyValuePair(Of String, Color)(p.Text, p.PieColor))
@@ -181,10 +182,11 @@ Namespace DASNetPieChart
 
         Public Sub AddPieChartPiece(ByVal key As String, ByVal pieColor As Color, ByVal textColor As Color, ByVal text As String, ByVal percentage As Double,
                                     Optional ByVal bHatch As Boolean = False, Optional ByVal hatchColor As Color = Nothing, Optional ByVal hatchStyle As HatchStyle = HatchStyle.Horizontal)
-            AddPiece(key, pieColor, textColor, text, percentage, 0, 0)
-            Pieces(Pieces.Count - 1).Hatch = bHatch
-            Pieces(Pieces.Count - 1).HatchColor = hatchColor
-            Pieces(Pieces.Count - 1).HatchStyle = hatchStyle
+            With AddPiece(key, pieColor, textColor, text, percentage, 0, 0)
+                .Hatch = bHatch
+                .HatchColor = hatchColor
+                .HatchStyle = hatchStyle
+            End With
         End Sub
 
         Friend Overrides Sub PaintChart(ByVal g As Graphics, ByVal body As Rectangle)
