@@ -16,7 +16,7 @@ Partial Public Class DemoMDIFrm
 
     ''' <summary>
     ''' Every link handler repeats the same steps: close the current sample, open the chosen one
-    ''' as a child of this window, make it fill the main area, and mark its link red.
+    ''' as a child of this window, make it fill the main area, and mark its link red, the others blue.
     ''' </summary>
     Private Sub lblOverView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblOverView.Click
         ' Closing and clearing the current sample first keeps at most one sample open. On the
@@ -39,6 +39,7 @@ Partial Public Class DemoMDIFrm
         ' picture box, which is docked left. Fill overrides the size set above and follows
         ' later resizes.
         NewMDIChild.Dock = DockStyle.Fill
+        ResetLinkColors()
         ' Red marks the link of the sample now shown.
         Me.lblOverView.ForeColor = Color.Red
     End Sub
@@ -57,6 +58,15 @@ Partial Public Class DemoMDIFrm
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Sets every link back to blue, so that the link marked red next is the only red one.
+    ''' </summary>
+    Private Sub ResetLinkColors()
+        For Each link As Control In Me.Controls
+            If TypeOf link Is Label Then link.ForeColor = Color.Blue
+        Next
+    End Sub
+
     Private Sub DemoMDIFrm_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Dim ActForm As Form = ActiveForm
     End Sub
@@ -74,6 +84,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Width = Me.ClientSize.Width
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
+        ResetLinkColors()
         Me.lblNetPieChart.ForeColor = Color.Red
     End Sub
 
@@ -90,6 +101,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblNetFlatPieChart.ForeColor = Color.Red
     End Sub
 
@@ -106,6 +118,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblNet3DPieChart.ForeColor = Color.Red
     End Sub
 
@@ -122,6 +135,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblBarChart.ForeColor = Color.Red
     End Sub
 
@@ -138,6 +152,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblFlatBarChart.ForeColor = Color.Red
     End Sub
 
@@ -154,6 +169,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblXYChart.ForeColor = Color.Red
     End Sub
 
@@ -170,6 +186,7 @@ Partial Public Class DemoMDIFrm
         NewMDIChild.Show()
         NewMDIChild.Dock = DockStyle.Fill
 
+        ResetLinkColors()
         Me.lblAngleChart.ForeColor = Color.Red
     End Sub
 End Class
