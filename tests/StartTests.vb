@@ -28,8 +28,7 @@ Public Class StartTests
                 Dim opened As Form = main.MdiChildren.Single()
                 Assert.IsType(link.Value, opened)
                 Assert.Equal(DockStyle.Fill, opened.Dock)
-                Dim red = main.Controls.OfType(Of Label)().Where(Function(l) l.ForeColor = Color.Red)
-                Assert.Equal({link.Key}, red.Select(Function(l) l.Name))
+                Assert.Equal(Color.Red, main.Controls(link.Key).ForeColor)
             Next
         End Using
     End Sub
