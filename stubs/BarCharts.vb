@@ -348,15 +348,17 @@ Namespace DasNetBarChart
                 FillBar(g, RectangleF.FromLTRB(Math.Min(a.X, b.X), Math.Min(a.Y, b.Y), Math.Max(a.X, b.X), Math.Max(a.Y, b.Y)), slot.Item)
             Next
             Using f As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-                For Each slot As BarSlot In If(ActualValueVisible, slots, New List(Of BarSlot))
-                    Dim ends As Double = If(slot.Value < 0, slot.Low, slot.Hi)
-                    Dim at As PointF = PointAt(slot.From + slot.Width / 2, ends, plot)
-                    Dim away As Single = If(slot.Value < 0, 1, -1) * (Font.Height \ 2 + 2)
-                    If Vertical Then at.Y += away Else at.X -= away * 2
-                    Using b As New SolidBrush(slot.Item.TextColor)
-                        g.DrawString(slot.Value.ToString("F" & Precision), Font, b, at, f)
-                    End Using
-                Next
+                If ActualValueVisible Then
+                    For Each slot As BarSlot In slots
+                        Dim ends As Double = If(slot.Value < 0, slot.Low, slot.Hi)
+                        Dim at As PointF = PointAt(slot.From + slot.Width / 2, ends, plot)
+                        Dim away As Single = If(slot.Value < 0, 1, -1) * (Font.Height \ 2 + 2)
+                        If Vertical Then at.Y += away Else at.X -= away * 2
+                        Using b As New SolidBrush(slot.Item.TextColor)
+                            g.DrawString(slot.Value.ToString("F" & Precision), Font, b, at, f)
+                        End Using
+                    Next
+                End If
                 Using b As New SolidBrush(ForeColor)
                     For Each label As IGrouping(Of Object, BarSlot) In slots.GroupBy(Function(s) If(GroupMode, CObj(s.Group), s.Item))
                         Dim middle As Single = (label.Min(Function(s) s.From) + label.Max(Function(s) s.From + s.Width)) / 2
@@ -601,11 +603,11 @@ Namespace DasNetBarChart
         ''' value, joined bar to bar or each drawn from the axis; then the legend placed inside.
         ''' </summary>
         Friend Overrides Sub DrawOver(ByVal g As Graphics, ByVal slots As List(Of BarSlot), ByVal plot As Rectangle)
+            Dim shapes As Marker() = {Marker.SolidTriangleUp, Marker.Star, Marker.Plus, Marker.Vertical}
             For Each curve As ChartCurve(Of DAS_FlatBarCurve) In Curves
                 Dim c As DAS_FlatBarCurve = curve.Settings
                 If Not c.bVisible Then Continue For
                 Dim points As PointF() = slots.Where(Function(s) s.Item.Key = c.strBarKey).Select(Function(s) PointAt(s.From + s.Width / 2, s.Value * c.dblPercentage / 100, plot)).ToArray()
-                Dim shapes As Marker() = {Marker.SolidTriangleUp, Marker.Star, Marker.Plus, Marker.Vertical}
                 Dim style As New CurveStyle With {.Name = c.strCurveName, .Color = c.cColor, .Dash = c.eLineStyle, .Width = c.iLineWidth, .Shape = shapes(c.ePointStyle), .Size = c.iPointSize,
                                                   .LineVisible = c.bLineVisible AndAlso c.eCurveType = DAS_FlatBarCurveType.Curve_BarToBar_Value}
                 If c.eCurveType = DAS_FlatBarCurveType.Curve_AxesToBar_Value AndAlso c.bLineVisible Then

@@ -94,7 +94,7 @@ Namespace DASNetPieChart
 
         ''' <summary>
         ''' One slice a piece, in the order added, sweeping its share of the total from twelve o'clock;
-        ''' holeWidth above 0 leaves a ring of that width; a piece's Height draws a darker band below it.
+        ''' ringWidth above 0 leaves a ring of that width; a piece's Height draws a darker band below it.
         ''' </summary>
         Friend Sub DrawPie(ByVal g As Graphics, ByVal bounds As RectangleF, ByVal showText As Boolean, ByVal showLines As Boolean, ByVal ringWidth As Single)
             Dim total As Double = Pieces.Sum(Function(p) p.Percentage)
