@@ -46,7 +46,6 @@ Partial Public Class DemoMDIFrm
 
 #Region "Load"
     Private Sub DemoMDIFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ActForm As Form = ActiveForm
         ' Opens the overview at startup so the main area is not empty. No earlier child exists
         ' yet, so nothing needs closing.
         Me.NewMDIChild = New Overview()
@@ -65,10 +64,6 @@ Partial Public Class DemoMDIFrm
         For Each link As Control In Me.Controls
             If TypeOf link Is Label Then link.ForeColor = Color.Blue
         Next
-    End Sub
-
-    Private Sub DemoMDIFrm_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        Dim ActForm As Form = ActiveForm
     End Sub
 
     Private Sub lblNetPieChart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblNetPieChart.Click
