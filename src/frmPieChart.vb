@@ -103,8 +103,6 @@ Public Class frmPieChart
     ''' Over a full swing mItem2 runs 5..55, mItem1 runs 40..15 and mItem3 runs 55..30.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim bOK As Boolean
-
         ' Direction is checked before stepping, so a bound is reached once and the next step turns
         ' back. From 25 in steps of 2, mItem2 lands exactly on 55 and 5. The >= and <= tests still
         ' turn it if the start value becomes even.
@@ -136,84 +134,84 @@ Public Class frmPieChart
         '//////////////////////////////////////////////////////////////////////////////////////
 
 
-        bOK = DaS_Net_PieChart2.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart2.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart2.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart2.UpdatPiecePercentage("Item2", mItem2, False)
         ' mItem3 is split across Item3 and Item4. Item4 takes the remainder, so the pair always
         ' adds up to mItem3 even though CInt rounds halves to the nearest even number. Example: 45
         ' gives 22 and 23, and 47 gives 24 and 23.
-        bOK = DaS_Net_PieChart2.UpdatPiecePercentage("Item3", CInt(mItem3 / 2), False)
+        DaS_Net_PieChart2.UpdatPiecePercentage("Item3", CInt(mItem3 / 2), False)
         ' Only the last update for a chart passes True, so the chart recalculates once, after all
         ' its pieces are set.
-        bOK = DaS_Net_PieChart2.UpdatPiecePercentage("Item4", mItem3 - CInt(mItem3 / 2), True)
+        DaS_Net_PieChart2.UpdatPiecePercentage("Item4", mItem3 - CInt(mItem3 / 2), True)
 
-        bOK = DaS_Net_PieChart1.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart1.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart1.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart1.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart1.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart1.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart3.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart3.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart3.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart3.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart3.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart3.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart4.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart4.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart4.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart4.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart4.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart4.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart5.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart5.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart5.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart5.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart5.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart5.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart6.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart6.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart6.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart6.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart6.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart6.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart7.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart7.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart7.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart7.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart7.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart7.UpdatPiecePercentage("Item3", mItem3, True)
 
         'Special case when we have 4th Chart Value
-        bOK = DaS_Net_PieChart8.UpdatPiecePercentage("Item1", mItem1 - 10, False)
-        bOK = DaS_Net_PieChart8.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart8.UpdatPiecePercentage("Item1", mItem1 - 10, False)
+        DaS_Net_PieChart8.UpdatPiecePercentage("Item2", mItem2, False)
         ' The offsets keep the four pieces at 100. The -10 on Item1 and -15 on Item3 are balanced
         ' by the fixed 25 on Item4. Item1 bottoms out at 5 and Item3 at 15, so no piece goes
         ' negative.
-        bOK = DaS_Net_PieChart8.UpdatPiecePercentage("Item3", mItem3 - 15, False)
-        bOK = DaS_Net_PieChart8.UpdatPiecePercentage("Item4", 25, True)
+        DaS_Net_PieChart8.UpdatPiecePercentage("Item3", mItem3 - 15, False)
+        DaS_Net_PieChart8.UpdatPiecePercentage("Item4", 25, True)
 
-        bOK = DaS_Net_PieChart9.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart9.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart9.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart9.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart9.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart9.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart10.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart10.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart10.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart10.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart10.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart10.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart11.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart11.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart11.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart11.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart11.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart11.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart12.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart12.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart12.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart12.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart12.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart12.UpdatPiecePercentage("Item3", mItem3, True)
 
         'Special case when we have 4th Chart Value
-        bOK = DaS_Net_PieChart13.UpdatPiecePercentage("Item1", mItem1 - 10, False)
-        bOK = DaS_Net_PieChart13.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart13.UpdatPiecePercentage("Item1", mItem1 - 10, False)
+        DaS_Net_PieChart13.UpdatPiecePercentage("Item2", mItem2, False)
         ' The offsets match DaS_Net_PieChart8, giving the same total of 100 and the same lowest
         ' values of 5 and 15.
-        bOK = DaS_Net_PieChart13.UpdatPiecePercentage("Item3", mItem3 - 15, False)
-        bOK = DaS_Net_PieChart13.UpdatPiecePercentage("Item4", 25, True)
+        DaS_Net_PieChart13.UpdatPiecePercentage("Item3", mItem3 - 15, False)
+        DaS_Net_PieChart13.UpdatPiecePercentage("Item4", 25, True)
 
-        bOK = DaS_Net_PieChart14.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart14.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart14.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart14.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart14.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart14.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart15.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart15.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart15.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart15.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart15.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart15.UpdatPiecePercentage("Item3", mItem3, True)
 
-        bOK = DaS_Net_PieChart16.UpdatPiecePercentage("Item1", mItem1, False)
-        bOK = DaS_Net_PieChart16.UpdatPiecePercentage("Item2", mItem2, False)
-        bOK = DaS_Net_PieChart16.UpdatPiecePercentage("Item3", mItem3, True)
+        DaS_Net_PieChart16.UpdatPiecePercentage("Item1", mItem1, False)
+        DaS_Net_PieChart16.UpdatPiecePercentage("Item2", mItem2, False)
+        DaS_Net_PieChart16.UpdatPiecePercentage("Item3", mItem3, True)
 
 
     End Sub
