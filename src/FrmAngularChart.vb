@@ -1,6 +1,6 @@
 Public Class frmAngularChart
 
-    Private iTemp1 As Integer
+    Private iPhaseShift As Integer
 
     Private Sub frmAngularChart_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The curve settings are declared without New and filled field by field. This one variable
@@ -43,14 +43,14 @@ Public Class frmAngularChart
 
         Next
 
-        ' iTemp1 is the phase offset, counted in 18-degree steps, that the timer advances.
-        iTemp1 = 0
+        ' iPhaseShift is the phase offset, counted in 18-degree steps, that the timer advances.
+        iPhaseShift = 0
     End Sub
 
     ''' <summary>
     ''' This runs every 500 ms. It keeps the same 20 angles and recomputes the values with the phase
-    ''' moved on by iTemp1 steps. Each curve therefore turns 18 degrees per tick and comes back to
-    ''' the same shape after 20 ticks, which is 10 seconds.
+    ''' moved on by iPhaseShift steps. Each curve therefore turns 18 degrees per tick and comes back
+    ''' to the same shape after 20 ticks, which is 10 seconds.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
@@ -73,13 +73,13 @@ Public Class frmAngularChart
         For i = 0 To 20 - 1 Step 1
 
             adAngle(0).Add(i * 18)
-            adData(0).Add(45 * (1 + Math.Sin(dAngle * (i + iTemp1) * 18)))
+            adData(0).Add(45 * (1 + Math.Sin(dAngle * (i + iPhaseShift) * 18)))
 
             adAngle(1).Add(i * 18)
-            adData(1).Add(45 * (1 + Math.Cos(dAngle * (i + iTemp1) * 18)))
+            adData(1).Add(45 * (1 + Math.Cos(dAngle * (i + iPhaseShift) * 18)))
 
             adAngle(2).Add(i * 18)
-            adData(2).Add(45 * (2 + Math.Sin(dAngle * (i + iTemp1) * 18) + Math.Cos(dAngle * (i + iTemp1) * 18)) / 2)
+            adData(2).Add(45 * (2 + Math.Sin(dAngle * (i + iPhaseShift) * 18) + Math.Cos(dAngle * (i + iPhaseShift) * 18)) / 2)
 
         Next
         ' Each angle list and its data list must have the same length and order, because the point
@@ -87,7 +87,7 @@ Public Class frmAngularChart
         Me.DaS_Net_AngularChart1.RefreshCurvePoint("Cur1", adAngle(0), adData(0))
         Me.DaS_Net_AngularChart1.RefreshCurvePoint("Cur2", adAngle(1), adData(1))
         Me.DaS_Net_AngularChart1.RefreshCurvePoint("Cur3", adAngle(2), adData(2))
-        iTemp1 = iTemp1 + 1
+        iPhaseShift = iPhaseShift + 1
     End Sub
 
     Private Sub ChkBKGradientMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkBKGradientMode.CheckedChanged

@@ -68,31 +68,31 @@ Public Class frmXYChart
 
         ' The phase grows by 2π/100 per X unit. An X step of 5 advances it by π/10, so 20 points
         ' cover 0 to 1.9π, just under one period.
-        Dim dbll As Double = 2 * Math.PI / 100
+        Dim dblPhaseStep As Double = 2 * Math.PI / 100
         Dim i As Integer
         For i = 0 To 19
-            DaS_Net_XYChart1.AddCurvePoint("Cur1", i * 5, 90 * Math.Sin(dbll * i * 5))
-            DaS_Net_XYChart1.AddCurvePoint("Cur2", i * 5, 90 * Math.Cos(dbll * i * 5))
+            DaS_Net_XYChart1.AddCurvePoint("Cur1", i * 5, 90 * Math.Sin(dblPhaseStep * i * 5))
+            DaS_Net_XYChart1.AddCurvePoint("Cur2", i * 5, 90 * Math.Cos(dblPhaseStep * i * 5))
             ' 45 * (sin + cos) peaks at 45 * √2, about 63.6.
-            DaS_Net_XYChart1.AddCurvePoint("Cur3", i * 5, 45 * (Math.Sin(dbll * i * 5) + Math.Cos(dbll * i * 5)))
+            DaS_Net_XYChart1.AddCurvePoint("Cur3", i * 5, 45 * (Math.Sin(dblPhaseStep * i * 5) + Math.Cos(dblPhaseStep * i * 5)))
         Next
 
         For i = 0 To 19
             ' X runs from -90 (i = 0) to 100 (i = 19) in steps of 10, inside chart 2's -100 to 100
             ' X range.
-            DaS_Net_XYChart2.AddCurvePoint("Cur1", 2 * i * 5 - 90, 80 * Math.Sin(dbll * i * 5))
-            DaS_Net_XYChart2.AddCurvePoint("Cur2", 2 * i * 5 - 90, 80 * Math.Cos(dbll * i * 5))
+            DaS_Net_XYChart2.AddCurvePoint("Cur1", 2 * i * 5 - 90, 80 * Math.Sin(dblPhaseStep * i * 5))
+            DaS_Net_XYChart2.AddCurvePoint("Cur2", 2 * i * 5 - 90, 80 * Math.Cos(dblPhaseStep * i * 5))
         Next
 
-        ' iTemp1 is the phase offset in points. iTemp2 is the index of the last point drawn on
-        ' chart 3.
-        iTemp1 = 0
-        iTemp2 = 0
+        ' iPhaseShift is the phase offset in points. iLastPoint is the index of the last point drawn
+        ' on chart 3.
+        iPhaseShift = 0
+        iLastPoint = 0
 
     End Sub
 
-    Dim iTemp1 As Integer
-    Dim iTemp2 As Integer
+    Dim iPhaseShift As Integer
+    Dim iLastPoint As Integer
 
     ''' <summary>
     ''' Runs on every tick of Timer1, every 500 ms. Every curve is rebuilt and its points replaced,
@@ -101,7 +101,7 @@ Public Class frmXYChart
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Dim ArrayX(-1), ArrayY(-1) As System.Collections.ArrayList
-        Dim dbll As Double = 2 * Math.PI / 100
+        Dim dblPhaseStep As Double = 2 * Math.PI / 100
 
         ReDim ArrayX(3)
         ReDim ArrayY(3)
@@ -116,13 +116,13 @@ Public Class frmXYChart
         Dim i As Integer
         For i = 0 To 19
             ArrayX(0).Add(i * 5)
-            ' Adding iTemp1 shifts the wave by one point (π/10) per tick. After 20 ticks, 10
+            ' Adding iPhaseShift shifts the wave by one point (π/10) per tick. After 20 ticks, 10
             ' seconds at the designer interval, the picture repeats.
-            ArrayY(0).Add(90 * Math.Sin(dbll * (i + iTemp1) * 5))
+            ArrayY(0).Add(90 * Math.Sin(dblPhaseStep * (i + iPhaseShift) * 5))
             ArrayX(1).Add(i * 5)
-            ArrayY(1).Add(90 * Math.Cos(dbll * (i + iTemp1) * 5))
+            ArrayY(1).Add(90 * Math.Cos(dblPhaseStep * (i + iPhaseShift) * 5))
             ArrayX(2).Add(i * 5)
-            ArrayY(2).Add(45 * (Math.Sin(dbll * (i + iTemp1) * 5) + Math.Cos(dbll * (i + iTemp1) * 5)))
+            ArrayY(2).Add(45 * (Math.Sin(dblPhaseStep * (i + iPhaseShift) * 5) + Math.Cos(dblPhaseStep * (i + iPhaseShift) * 5)))
         Next
 
         ' These curve keys must match those registered in Load.
@@ -141,15 +141,15 @@ Public Class frmXYChart
         ArrayY1(1) = New System.Collections.ArrayList
 
         Dim rnd As New Random
-        Dim tt As Double = rnd.NextDouble
+        Dim dblRandom As Double
         For i = 0 To 19
             ' One random draw per index is shared by both curves, so at each X both move by the
             ' same offset in [-10, 10). With an amplitude of 80 the values stay below 90.
-            tt = rnd.NextDouble
+            dblRandom = rnd.NextDouble
             ArrayX1(0).Add(2 * i * 5 - 90)
-            ArrayY1(0).Add(80 * Math.Sin(dbll * (i + iTemp1) * 5) + 10 * (2 * tt - 1))
+            ArrayY1(0).Add(80 * Math.Sin(dblPhaseStep * (i + iPhaseShift) * 5) + 10 * (2 * dblRandom - 1))
             ArrayX1(1).Add(2 * i * 5 - 90)
-            ArrayY1(1).Add(80 * Math.Cos(dbll * (i + iTemp1) * 5) + 10 * (2 * tt - 1))
+            ArrayY1(1).Add(80 * Math.Cos(dblPhaseStep * (i + iPhaseShift) * 5) + 10 * (2 * dblRandom - 1))
         Next
         DaS_Net_XYChart2.RefreshCurvePoint("Cur1", ArrayX1(0), ArrayY1(0))
         DaS_Net_XYChart2.RefreshCurvePoint("Cur2", ArrayX1(1), ArrayY1(1))
@@ -157,7 +157,7 @@ Public Class frmXYChart
         ' This is incremented after charts 1 and 2 but before chart 3, so chart 3 runs one point
         ' ahead in phase. The counter grows without bound, but only its value modulo 20 changes
         ' the output.
-        iTemp1 += 1
+        iPhaseShift += 1
 
         Dim ArrayX2(-1), ArrayY2(-1) As System.Collections.ArrayList
         ReDim ArrayX2(2)
@@ -169,24 +169,24 @@ Public Class frmXYChart
         ArrayY2(1) = New System.Collections.ArrayList
 
         Dim j As Integer
-        ' Draws iTemp2 + 1 points, so chart 3 grows from 1 point to 21 (X 0 to 100) and then
+        ' Draws iLastPoint + 1 points, so chart 3 grows from 1 point to 21 (X 0 to 100) and then
         ' starts over.
-        For j = 0 To iTemp2
+        For j = 0 To iLastPoint
             ArrayX2(0).Add(j * 5)
             ' The 60 * j / 20 term adds a rise of 3 per point, reaching 60 at j = 20, so the sum
             ' stays within 90.
-            ArrayY2(0).Add(30 * Math.Sin(dbll * (j + iTemp1) * 5) + 60 * j / 20)
-            tt = rnd.NextDouble()
+            ArrayY2(0).Add(30 * Math.Sin(dblPhaseStep * (j + iPhaseShift) * 5) + 60 * j / 20)
+            dblRandom = rnd.NextDouble()
             ArrayX2(1).Add(j * 5)
             ' Noise of up to ±40 on an amplitude of 50 keeps values within ±90.
-            ArrayY2(1).Add(50 * Math.Cos(dbll * (j + iTemp1) * 5) + 40 * (2 * tt - 1))
+            ArrayY2(1).Add(50 * Math.Cos(dblPhaseStep * (j + iPhaseShift) * 5) + 40 * (2 * dblRandom - 1))
         Next
 
         DaS_Net_XYChart3.RefreshCurvePoint("Cur1", ArrayX2(0), ArrayY2(0))
         DaS_Net_XYChart3.RefreshCurvePoint("Cur2", ArrayX2(1), ArrayY2(1))
-        iTemp2 += 1
+        iLastPoint += 1
         ' Resetting after the 21-point frame makes the next tick start again from a single point.
-        If iTemp2 > 20 Then iTemp2 = 0
+        If iLastPoint > 20 Then iLastPoint = 0
     End Sub
 
     ''' <summary>
